@@ -27,12 +27,12 @@ Module key
             kc = ((Asc(cc) * lc * Len(ApplicationKey)) + 1) Mod Len(ValidCharacters) + 1
 
             ' XOR the character against 'kc'
-            ch = Chr$(Asc(ch) Xor kc)
+            ch = Chr(Asc(ch) Xor kc)
 
             kc = ((Asc(cc) * lc * Len(UserName)) + 1) Mod Len(ValidCharacters) + 1
 
             'XOR again
-            ch = Chr$(Asc(ch) Xor kc)
+            ch = Chr(Asc(ch) Xor kc)
 
             ' Now XOR the character against cc
             ptr = CStr((Asc(ch) Xor Asc(cc)) Mod Len(ValidCharacters) + 1)
