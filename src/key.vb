@@ -98,7 +98,7 @@ Module key
     Public Sub SendMail(ByVal StrMailfrom As String, ByVal StrMailTo As String, ByVal StrMailSubj As String, ByVal StrMailBody As String, ByVal FlagMailformat As Boolean)
         Try
             Dim client As New System.Net.Mail.SmtpClient
-            client.Host = "smtp.1and1.com"
+            client.Host = My.Settings.SmtpHost
             client.Credentials = New System.Net.NetworkCredential("register@mailer.example", "YOUR_SMTP_PASSWORD")
             client.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.Network
 
