@@ -20,10 +20,9 @@ Public Class Form6
         If RadioButton2.Checked = True Then
             SaveFileDialog1.Filter = "Text Files (*.txt)|*.txt"
             SaveFileDialog1.DefaultExt = "*.txt"
-            SaveFileDialog1.ShowDialog()
             ' Leaving here also skips Me.Hide, so the dialog stays open. A cancelled CSV save
             ' returns to the caller and the dialog still hides.
-            If SaveFileDialog1.FileName = "" Then
+            If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then
                 Exit Sub
             End If
             data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " Order By QNo ASC")
@@ -465,8 +464,7 @@ Public Class Form6
         cid = Start.DataGridView1.Item(3, i).Value
         SaveFileDialog1.Filter = "CSV Files (*.csv)|*.csv"
         SaveFileDialog1.DefaultExt = "*.csv"
-        SaveFileDialog1.ShowDialog()
-        If SaveFileDialog1.FileName = "" Then
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then
             Exit Sub
         End If
         data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " Order By QNo ASC")

@@ -114,6 +114,23 @@ Public Class Form6Tests
     End Sub
 
     <Fact>
+    Public Sub ACancelledCsvSaveLeavesTheFileSavedBeforeAsItWas()
+        Fill(1)
+        Dim csv = Path.Combine(output, "kept.csv")
+        File.Delete(csv)
+        Dim saved As String = Nothing
+        OnOwnThread(Sub()
+                        Produce(Sub(f) f.RadioButton5.Checked = True, csv)
+                        saved = File.ReadAllText(csv)
+                        Dim forms = MyProject.Forms
+                        forms.Start.DataGridView1.CurrentCell = forms.Start.DataGridView1.Item(0, 1)
+                        AnswerSave(forms.Form6.SaveFileDialog1, Nothing)
+                        Produce(Sub(f) f.RadioButton5.Checked = True)
+                    End Sub)
+        Assert.Equal(saved, File.ReadAllText(csv))
+    End Sub
+
+    <Fact>
     Public Sub ReportsHaveNoScoreLineWhenTheTestIsNotScored()
         Fill(0)
         OnOwnThread(Sub()

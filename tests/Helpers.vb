@@ -74,8 +74,8 @@ Module Helpers
     End Sub
 
     ''' <summary>
-    ''' Answers the next save dialog of dialog with the file name path, as a person types it. The
-    ''' dialog is modal, so this runs once it is on screen; a failure closes it and fails the test.
+    ''' Answers the next save dialog of dialog with the file name path, as a person types it, or
+    ''' presses Cancel when path is Nothing. The dialog is modal, so this runs once it is on screen; a failure closes it and fails the test.
     ''' </summary>
     Sub AnswerSave(ByVal dialog As SaveFileDialog, ByVal path As String)
         Dim field = Function(name As String) GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
@@ -86,7 +86,7 @@ Module Helpers
                       RemoveHandler Application.Idle, handler
                       Try
                           CType(field("fileNameComboBox"), ComboBox).Text = path
-                          CType(field("openSaveButton"), Button).PerformClick()
+                          CType(field(If(path Is Nothing, "cancelButton", "openSaveButton")), Button).PerformClick()
                       Catch ex As Exception
                           If failure Is Nothing Then failure = ex
                           window.Close()
