@@ -166,11 +166,12 @@ Public Class Form6
         data.sel("Select * from Questions where NN=1 and TestID=" & tid)
         ' A question flagged NN=1 adds its Nar text only when the client's answer matches TF, that
         ' is TF "T" with "True" or TF "F" with "False". Matching texts run together in one
-        ' paragraph, separated by two spaces.
+        ' paragraph, separated by two spaces. A question that the client left unanswered adds none.
         While data.dr.Read
             ' The inner lookup goes through selb and drb so the outer reader dr keeps its place in
             ' the question list.
             data.selb("Select * from Responses where ClientID=" & cid & " and TestID=" & tid & " and QNo=" & data.dr.Item("QNo"))
+            tempans = Nothing
             While data.drb.Read
                 tempans = data.drb.Item("Response")
             End While
@@ -309,6 +310,7 @@ Public Class Form6
         data.sel("Select * from Questions where NN=1 and TestID=" & tid)
         While data.dr.Read
             data.selb("Select * from Responses where ClientID=" & cid & " and TestID=" & tid & " and QNo=" & data.dr.Item("QNo"))
+            tempans = Nothing
             While data.drb.Read
                 tempans = data.drb.Item("Response")
             End While
@@ -432,6 +434,7 @@ Public Class Form6
         data.sel("Select * from Questions where NN=1 and TestID=" & tid)
         While data.dr.Read
             data.selb("Select * from Responses where ClientID=" & cid & " and TestID=" & tid & " and QNo=" & data.dr.Item("QNo"))
+            tempans2 = Nothing
             While data.drb.Read
                 tempans2 = data.drb.Item("Response")
             End While
@@ -479,6 +482,8 @@ Public Class Form6
             data.selb("Select * from Questions where TestID = " & tid & " and QNo=" & data.dr.Item("QNo"))
             While data.drb.Read
                 question = data.drb.Item("Question")
+                ' A question holding a comma, a quote or a line break is quoted, its quotes doubled.
+                If question.IndexOfAny((",""" & vbCrLf).ToCharArray()) >= 0 Then question = """" & question.Replace("""", """""") & """"
                 ' Points follow the same rule as the report score: IFT for "True", IFF for
                 ' anything else.
                 If data.dr.Item("Response") = "True" Then

@@ -87,7 +87,7 @@ Public Class Form6Tests
     End Sub
 
     <Fact>
-    Public Sub ExportWritesOneLetterALineOrAllOnOneLine()
+    Public Sub ExportWritesOneLetterALineOrAllOnOneLineAndNothingWhenCancelled()
         Fill(1)
         Dim multi = Path.Combine(output, "multi.txt")
         Dim oneLine = Path.Combine(output, "oneLine.txt")
@@ -99,18 +99,24 @@ Public Class Form6Tests
                                     f.RadioButton2.Checked = True
                                     f.CheckBox1.Checked = False
                                 End Sub, oneLine)
+                        AnswerSave(MyProject.Forms.Form6.SaveFileDialog1, Nothing)
+                        Produce(Sub(f)
+                                    f.RadioButton2.Checked = True
+                                    f.CheckBox1.Checked = True
+                                End Sub)
                     End Sub)
         Assert.Equal({"T", "F", "F", "T", "T"}, File.ReadAllLines(multi))
         Assert.Equal({"TFFTT"}, File.ReadAllLines(oneLine))
     End Sub
 
     <Fact>
-    Public Sub CsvWritesTheHeaderAndEachAnswerWithItsPoints()
+    Public Sub CsvWritesTheHeaderAndEachAnswerWithItsPointsQuotingAQuestionWithAComma()
         Fill(1)
         Dim csv = Path.Combine(output, "results.csv")
         File.Delete(csv)
+        Exec("update Questions set Question = 'Q two, or not' where QNo = 2")
         OnOwnThread(Sub() Produce(Sub(f) f.RadioButton5.Checked = True, csv))
-        Assert.Equal({"QNo, Question, Response, Points", "1,Q one,True,3", "2,Q two,False,1", "3,Q three,False,5", "4,Q four,True,4", "5,Q five,True,1"}, File.ReadAllLines(csv))
+        Assert.Equal({"QNo, Question, Response, Points", "1,Q one,True,3", "2,""Q two, or not"",False,1", "3,Q three,False,5", "4,Q four,True,4", "5,Q five,True,1"}, File.ReadAllLines(csv))
     End Sub
 
     <Fact>
