@@ -97,20 +97,24 @@ Module key
     End Function
     Public Sub SendMail(ByVal StrMailfrom As String, ByVal StrMailTo As String, ByVal StrMailSubj As String, ByVal StrMailBody As String, ByVal FlagMailformat As Boolean)
         Try
-            Dim client As New System.Net.Mail.SmtpClient
-            client.Host = My.Settings.SmtpHost
-            client.Credentials = New System.Net.NetworkCredential("register@mailer.example", "YOUR_SMTP_PASSWORD")
-            client.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.Network
+            Using client As New System.Net.Mail.SmtpClient
+                client.Host = My.Settings.SmtpHost
+                client.Credentials = New System.Net.NetworkCredential("register@mailer.example", "YOUR_SMTP_PASSWORD")
+                client.DeliveryMethod = Net.Mail.SmtpDeliveryMethod.Network
 
-            Dim mail As New System.Net.Mail.MailMessage()
-            mail.From = New System.Net.Mail.MailAddress(StrMailfrom)
-            mail.To.Add(StrMailTo)
-            mail.Subject = StrMailSubj
-            mail.IsBodyHtml = True ' For Email in HTML format
-            mail.DeliveryNotificationOptions = System.Net.Mail.DeliveryNotificationOptions.OnFailure
-            mail.Body = StrMailBody
-            client.Send(mail)
+                Using mail As New System.Net.Mail.MailMessage()
+                    mail.From = New System.Net.Mail.MailAddress(StrMailfrom)
+                    mail.To.Add(StrMailTo)
+                    mail.Subject = StrMailSubj
+                    mail.IsBodyHtml = FlagMailformat ' True for Email in HTML format, False for plain text
+                    mail.DeliveryNotificationOptions = System.Net.Mail.DeliveryNotificationOptions.OnFailure
+                    mail.Body = StrMailBody
+                    client.Send(mail)
+                End Using
+            End Using
         Catch ex As Exception
+            ' The caller learns that the mail was not sent.
+            Throw
         End Try
     End Sub
 End Module
