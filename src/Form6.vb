@@ -1,7 +1,7 @@
 Imports System.IO
 Public Class Form6
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim tempfad As String
+        Dim letters As String
         data.Connect()
         Dim i As Integer
         ' The test id comes from column 3 of Form4's current grid row and the client id from
@@ -40,14 +40,14 @@ Public Class Form6
                 ' With Multi-Line checked, each letter goes on its own line. Otherwise the letters
                 ' are joined in QNo order, so True, False, True gives the single line "TFT".
                 If CheckBox1.Checked = False Then
-                    tempfad = tempfad & letter
+                    letters = letters & letter
                 End If
                 If CheckBox1.Checked = True Then
                     sw1.WriteLine(letter)
                 End If
             End While
             If CheckBox1.Checked = False Then
-                sw1.WriteLine(tempfad)
+                sw1.WriteLine(letters)
             End If
             sw1.Close()
             data.Disconnect()
@@ -96,7 +96,7 @@ Public Class Form6
         Dim fname As String
         Dim lname As String
         Dim dob As String
-        Dim x As Integer
+        Dim scoring As Integer
         i = Form4.DataGridView1.CurrentRow.Index
         tid = Form4.DataGridView1.Item(3, i).Value
         i = Start.DataGridView1.CurrentRow.Index
@@ -104,9 +104,9 @@ Public Class Form6
         i = Form4.DataGridView1.CurrentRow.Index
         Dim tname As String
         tname = Form4.DataGridView1.Item(0, i).Value
-        Dim name As String
-        name = "select * from Clients where ClientID=" & cid
-        data.sel(name)
+        Dim sql As String
+        sql = "select * from Clients where ClientID=" & cid
+        data.sel(sql)
         ' If several rows match, the last one read wins. With none, the fields stay Nothing and
         ' print as empty.
         While data.dr.Read
@@ -117,8 +117,8 @@ Public Class Form6
 
         ' ExamsTaken stores the test id in the ExamID column. With several matches, the last
         ' StartDate read is shown.
-        name = "select * from ExamsTaken where ClientID=" & cid & " and ExamID=" & tid
-        data.sel(name)
+        sql = "select * from ExamsTaken where ClientID=" & cid & " and ExamID=" & tid
+        data.sel(sql)
         While data.dr.Read
             edate = data.dr.Item("StartDate")
         End While
@@ -184,11 +184,11 @@ Public Class Form6
         End While
         data.sel("select * from tests Where testid=" & tid)
         While data.dr.Read
-            x = data.dr.Item("Score")
+            scoring = data.dr.Item("Score")
         End While
-        ' Scoring runs only when the test's Score column is exactly 1. With no tests row, x stays
-        ' 0 and no score line is written.
-        If x = 1 Then
+        ' Scoring runs only when the test's Score column is exactly 1. With no tests row,
+        ' scoring stays 0 and no score line is written.
+        If scoring = 1 Then
             data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " order by QNo ASC")
             Dim score As Integer
             Dim temScore As Integer
@@ -234,17 +234,17 @@ Public Class Form6
         i = Form4.DataGridView1.CurrentRow.Index
         Dim tname As String
         tname = Form4.DataGridView1.Item(0, i).Value
-        Dim name As String
-        name = "select * from Clients where ClientID=" & cid
-        data.sel(name)
+        Dim sql As String
+        sql = "select * from Clients where ClientID=" & cid
+        data.sel(sql)
         While data.dr.Read
             fname = data.dr.Item("FNAME")
             lname = data.dr.Item("LNAME")
             dob = data.dr.Item("DOB")
         End While
 
-        name = "select * from ExamsTaken where ClientID=" & cid & " and ExamID=" & tid
-        data.sel(name)
+        sql = "select * from ExamsTaken where ClientID=" & cid & " and ExamID=" & tid
+        data.sel(sql)
         While data.dr.Read
             edate = data.dr.Item("StartDate")
         End While
@@ -279,21 +279,21 @@ Public Class Form6
 
 
         data.sel("select * from tests Where testid=" & tid)
-        Dim tempScoree As Integer
+        Dim scoring As Integer
         While data.dr.Read
-            tempScoree = Convert.ToInt32(data.dr.Item("Score"))
+            scoring = Convert.ToInt32(data.dr.Item("Score"))
         End While
-        If tempScoree = 1 Then
+        If scoring = 1 Then
             data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " order by QNo ASC")
             Dim score As Integer
-            Dim response2 As String
+            Dim response As String
             Dim temScore As Integer
             Dim temScoreF As Integer
             While data.dr.Read
-                response2 = data.dr.Item("Response")
+                response = data.dr.Item("Response")
                 data.selb("Select * from Questions where TestID = " & tid & " and QNo=" & data.dr.Item("QNo"))
                 While data.drb.Read
-                    If response2 = "True" Then
+                    If response = "True" Then
                         temScore = Convert.ToInt32(data.drb.Item("IFT"))
                         score = score + temScore
                     Else
@@ -338,7 +338,7 @@ Public Class Form6
         Dim fname As String
         Dim lname As String
         Dim dob As String
-        Dim x As Integer
+        Dim scoring As Integer
         i = Form4.DataGridView1.CurrentRow.Index
         tid = Form4.DataGridView1.Item(3, i).Value
         i = Start.DataGridView1.CurrentRow.Index
@@ -346,17 +346,17 @@ Public Class Form6
         i = Form4.DataGridView1.CurrentRow.Index
         Dim tname As String
         tname = Form4.DataGridView1.Item(0, i).Value
-        Dim name As String
-        name = "select * from Clients where ClientID=" & cid
-        data.sel(name)
+        Dim sql As String
+        sql = "select * from Clients where ClientID=" & cid
+        data.sel(sql)
         While data.dr.Read
             fname = data.dr.Item("FNAME")
             lname = data.dr.Item("LNAME")
             dob = data.dr.Item("DOB")
         End While
 
-        name = "select * from ExamsTaken where ClientID=" & cid & " and ExamID=" & tid
-        data.sel(name)
+        sql = "select * from ExamsTaken where ClientID=" & cid & " and ExamID=" & tid
+        data.sel(sql)
         While data.dr.Read
             edate = data.dr.Item("StartDate")
         End While
@@ -401,24 +401,24 @@ Public Class Form6
             End While
             Form2.RichTextBox1.AppendText(data.dr.Item("QNo") & ".  " & question & " - " & data.dr.Item("Response") + Environment.NewLine + Environment.NewLine)
         End While
-        Dim tempans2 As String
+        Dim tempans As String
 
         data.sel("select * from tests Where testid=" & tid)
         While data.dr.Read
-            x = data.dr.Item("Score")
+            scoring = data.dr.Item("Score")
         End While
-        If x = 1 Then
+        If scoring = 1 Then
 
             data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " order by QNo ASC")
             Dim score As Integer
-            Dim response2 As String
+            Dim response As String
             Dim temScore As Integer
             Dim temScoreF As Integer
             While data.dr.Read
-                response2 = data.dr.Item("Response")
+                response = data.dr.Item("Response")
                 data.selb("Select * from Questions where TestID = " & tid & " and QNo=" & data.dr.Item("QNo"))
                 While data.drb.Read
-                    If response2 = "True" Then
+                    If response = "True" Then
                         temScore = Convert.ToInt32(data.drb.Item("IFT"))
                         score = score + temScore
                     Else
@@ -434,14 +434,14 @@ Public Class Form6
         data.sel("Select * from Questions where NN=1 and TestID=" & tid)
         While data.dr.Read
             data.selb("Select * from Responses where ClientID=" & cid & " and TestID=" & tid & " and QNo=" & data.dr.Item("QNo"))
-            tempans2 = Nothing
+            tempans = Nothing
             While data.drb.Read
-                tempans2 = data.drb.Item("Response")
+                tempans = data.drb.Item("Response")
             End While
-            If data.dr.Item("TF").ToString = "T" And tempans2 = "True" Then
+            If data.dr.Item("TF").ToString = "T" And tempans = "True" Then
                 Form2.RichTextBox1.AppendText(data.dr.Item("Nar") & "  ")
             End If
-            If data.dr.Item("TF").ToString = "F" And tempans2 = "False" Then
+            If data.dr.Item("TF").ToString = "F" And tempans = "False" Then
                 Form2.RichTextBox1.AppendText(data.dr.Item("Nar") & "  ")
             End If
         End While
@@ -477,7 +477,7 @@ Public Class Form6
         ' The Points column shows IFT or IFF on every row, whatever the test's Score setting.
         sw1.WriteLine("QNo, Question, Response, Points")
         Dim question As String
-        Dim ifT As String
+        Dim points As String
         While data.dr.Read
             data.selb("Select * from Questions where TestID = " & tid & " and QNo=" & data.dr.Item("QNo"))
             While data.drb.Read
@@ -487,12 +487,12 @@ Public Class Form6
                 ' Points follow the same rule as the report score: IFT for "True", IFF for
                 ' anything else.
                 If data.dr.Item("Response") = "True" Then
-                    ifT = data.drb.Item("IFT")
+                    points = data.drb.Item("IFT")
                 Else
-                    ifT = data.drb.Item("IFF")
+                    points = data.drb.Item("IFF")
                 End If
             End While
-            sw1.WriteLine(data.dr.Item("QNo") & "," & question & "," & data.dr.Item("Response") & "," & ifT)
+            sw1.WriteLine(data.dr.Item("QNo") & "," & question & "," & data.dr.Item("Response") & "," & points)
         End While
         sw1.Close()
         data.Disconnect()
