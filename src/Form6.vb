@@ -125,7 +125,6 @@ Public Class Form6
 
         Form2.RichTextBox1.Text = ""
         Dim myfont As New Font("Arial", 14, FontStyle.Regular, GraphicsUnit.Point)
-        Dim myfont2 As New Font("Arial", 12, FontStyle.Regular, GraphicsUnit.Point)
 
         Form2.RichTextBox1.Font = myfont
         ' The alignment applies to text appended next, so only the title line is centered.
@@ -191,8 +190,6 @@ Public Class Form6
         If scoring = 1 Then
             data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " order by QNo ASC")
             Dim score As Integer
-            Dim temScore As Integer
-            Dim temScoreF As Integer
             ' Score is the sum over the client's answers of IFT for a "True" answer and IFF for
             ' anything else. For example, Q1 True with IFT 3 plus Q2 False with IFF 1 gives 4.
             While data.dr.Read
@@ -200,11 +197,9 @@ Public Class Form6
                 data.selb("Select * from Questions where TestID = " & tid & " and QNo=" & data.dr.Item("QNo"))
                 While data.drb.Read
                     If response = "True" Then
-                        temScore = Convert.ToInt32(data.drb.Item("IFT"))
-                        score = score + temScore
+                        score = score + Convert.ToInt32(data.drb.Item("IFT"))
                     Else
-                        temScoreF = Convert.ToInt32(data.drb.Item("IFF"))
-                        score = score + temScoreF
+                        score = score + Convert.ToInt32(data.drb.Item("IFF"))
                     End If
                 End While
             End While
@@ -251,7 +246,6 @@ Public Class Form6
 
         Form2.RichTextBox1.Text = ""
         Dim myfont As New Font("Arial", 14, FontStyle.Regular, GraphicsUnit.Point)
-        Dim myfont2 As New Font("Arial", 12, FontStyle.Regular, GraphicsUnit.Point)
 
         Form2.RichTextBox1.Font = myfont
         Form2.RichTextBox1.SelectionAlignment = HorizontalAlignment.Center
@@ -287,18 +281,14 @@ Public Class Form6
             data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " order by QNo ASC")
             Dim score As Integer
             Dim response As String
-            Dim temScore As Integer
-            Dim temScoreF As Integer
             While data.dr.Read
                 response = data.dr.Item("Response")
                 data.selb("Select * from Questions where TestID = " & tid & " and QNo=" & data.dr.Item("QNo"))
                 While data.drb.Read
                     If response = "True" Then
-                        temScore = Convert.ToInt32(data.drb.Item("IFT"))
-                        score = score + temScore
+                        score = score + Convert.ToInt32(data.drb.Item("IFT"))
                     Else
-                        temScoreF = Convert.ToInt32(data.drb.Item("IFF"))
-                        score = score + temScoreF
+                        score = score + Convert.ToInt32(data.drb.Item("IFF"))
                     End If
                 End While
             End While
@@ -363,7 +353,6 @@ Public Class Form6
 
         Form2.RichTextBox1.Text = ""
         Dim myfont As New Font("Arial", 14, FontStyle.Regular, GraphicsUnit.Point)
-        Dim myfont2 As New Font("Arial", 12, FontStyle.Regular, GraphicsUnit.Point)
 
         Form2.RichTextBox1.Font = myfont
         Form2.RichTextBox1.SelectionAlignment = HorizontalAlignment.Center
@@ -412,18 +401,14 @@ Public Class Form6
             data.sel("select * from Responses where TestID=" & tid & " and ClientID=" & cid & " order by QNo ASC")
             Dim score As Integer
             Dim response As String
-            Dim temScore As Integer
-            Dim temScoreF As Integer
             While data.dr.Read
                 response = data.dr.Item("Response")
                 data.selb("Select * from Questions where TestID = " & tid & " and QNo=" & data.dr.Item("QNo"))
                 While data.drb.Read
                     If response = "True" Then
-                        temScore = Convert.ToInt32(data.drb.Item("IFT"))
-                        score = score + temScore
+                        score = score + Convert.ToInt32(data.drb.Item("IFT"))
                     Else
-                        temScoreF = Convert.ToInt32(data.drb.Item("IFF"))
-                        score = score + temScoreF
+                        score = score + Convert.ToInt32(data.drb.Item("IFF"))
                     End If
                 End While
             End While
